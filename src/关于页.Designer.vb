@@ -23,7 +23,7 @@ Partial Class 关于页
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(关于页))
-        Me.LinkLabel5 = New System.Windows.Forms.LinkLabel()
+        Me.检查更新 = New System.Windows.Forms.LinkLabel()
         Me.FlowLayoutPanel34 = New System.Windows.Forms.FlowLayoutPanel()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.FlowLayoutPanel35 = New System.Windows.Forms.FlowLayoutPanel()
@@ -61,16 +61,16 @@ Partial Class 关于页
         CType(Me.用户级别图标, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'LinkLabel5
+        '检查更新
         '
-        Me.LinkLabel5.AutoSize = True
-        Me.LinkLabel5.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.LinkLabel5.Location = New System.Drawing.Point(240, 132)
-        Me.LinkLabel5.Name = "LinkLabel5"
-        Me.LinkLabel5.Size = New System.Drawing.Size(56, 17)
-        Me.LinkLabel5.TabIndex = 51
-        Me.LinkLabel5.TabStop = True
-        Me.LinkLabel5.Text = "检查更新"
+        Me.检查更新.AutoSize = True
+        Me.检查更新.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.检查更新.Location = New System.Drawing.Point(240, 132)
+        Me.检查更新.Name = "检查更新"
+        Me.检查更新.Size = New System.Drawing.Size(56, 17)
+        Me.检查更新.TabIndex = 51
+        Me.检查更新.TabStop = True
+        Me.检查更新.Text = "检查更新"
         '
         'FlowLayoutPanel34
         '
@@ -349,7 +349,7 @@ Partial Class 关于页
         Me.Controls.Add(Me.Label未开通提示)
         Me.Controls.Add(Me.用户级别)
         Me.Controls.Add(Me.FlowLayoutPanel1)
-        Me.Controls.Add(Me.LinkLabel5)
+        Me.Controls.Add(Me.检查更新)
         Me.Controls.Add(Me.FlowLayoutPanel34)
         Me.Controls.Add(Me.Label33)
         Me.Controls.Add(Me.FlowLayoutPanel32)
@@ -384,7 +384,7 @@ Partial Class 关于页
 
     End Sub
 
-    Friend WithEvents LinkLabel5 As LinkLabel
+    Friend WithEvents 检查更新 As LinkLabel
     Friend WithEvents FlowLayoutPanel34 As FlowLayoutPanel
     Friend WithEvents Label34 As Label
     Friend WithEvents FlowLayoutPanel35 As FlowLayoutPanel

@@ -25,7 +25,7 @@ Public Class 关于页
         激活页.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+    Private Sub 检查更新_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 检查更新.LinkClicked
         Process.Start("http://updates.example/?id=14")
     End Sub
 End Class
